@@ -5,7 +5,7 @@ Public Class frmScores
         ' Upper bounds, so indexes run 0-2 and 0-9; row 0 and column 0 stay zero and are never
         ' read.
         Dim Score(2, 9) As Integer
-        Dim Team As Integer
+        Dim Runs As Integer
 
         ' Create a 3x10 array containing the numeric score by team 
         ' for each inning.
@@ -56,20 +56,20 @@ Public Class frmScores
 
         ' Now add up the runs
 
-        Team = 0
+        Runs = 0
         For Inning = 1 To 9
-            Team = Team + Score(1, Inning) ' Visitor
+            Runs = Runs + Score(1, Inning) ' Visitor
         Next Inning
         ' Visitor total: 2+0+1+0+2+1+0+0+4 = 10.
-        VRuns.Text = CStr(Team)
+        VRuns.Text = CStr(Runs)
 
         ' Reset is required, or the home total would start from the visitor's 10 and show 18.
-        Team = 0
+        Runs = 0
         For Inning = 1 To 9
-            Team = Team + Score(2, Inning) ' Home
+            Runs = Runs + Score(2, Inning) ' Home
         Next Inning
         ' Home total: 0+2+2+1+0+1+0+1+1 = 8.
-        HRuns.Text = CStr(Team)
+        HRuns.Text = CStr(Runs)
 
     End Sub
 
